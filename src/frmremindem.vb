@@ -351,8 +351,9 @@ Public Class frmremindem
         FileClose(rfile)
 
         ' Removes notes whose to date is before today by shifting later slots down one place. This
-        ' keeps the list packed with no gaps, which Save and Deactivate depend on.
-        For x = 0 To 59
+        ' keeps the list packed with no gaps, which Save and Deactivate depend on. The scan runs from
+        ' the end, so the note shifted into slot x has been checked already.
+        For x = 59 To 0 Step -1
             If Not Bugmelist_1(x).note = "" Then
                 ' A note ending today is kept.
                 If Bugmelist_1(x).todate < System.DateTime.Today Then
@@ -395,7 +396,7 @@ Public Class frmremindem
         FileOpen(rfile, remdat2_path, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
         FileClose(rfile)
 
-        For x = 0 To 59
+        For x = 59 To 0 Step -1
             If Not Bugmelist_2(x).note = "" Then
                 If Bugmelist_2(x).todate < System.DateTime.Today Then
                     For y = x To 59
@@ -437,7 +438,7 @@ Public Class frmremindem
         FileOpen(rfile, remdat3_path, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
         FileClose(rfile)
 
-        For x = 0 To 59
+        For x = 59 To 0 Step -1
             If Not Bugmelist_3(x).note = "" Then
                 If Bugmelist_3(x).todate < System.DateTime.Today Then
                     For y = x To 59
