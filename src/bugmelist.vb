@@ -14,7 +14,8 @@ Public Module bugmelist
 
     ''' <summary>
     ''' Slots 0 to 60 hold notes. Slot 61 is never filled, so the scans that stop at the first empty
-    ''' note also stop when all 61 slots are in use.
+    ''' note also stop when all 61 slots are in use. Load blanks it too, and dropping a note from a
+    ''' full list moves it into slot 60.
     ''' </summary>
     Public Bugmelist_1(61) As bugme
     Public Bugmelist_2(61) As bugme

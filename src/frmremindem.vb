@@ -106,16 +106,16 @@ Public Class frmremindem
                 End If
         End Select
         If optthisyearfrom.Checked = True Then
-            fyear = Year(Date.Today)
+            fyear = Date.Today.Year
         End If
         If optnextyearfrom.Checked = True Then
-            fyear = Year(Date.Today) + 1
+            fyear = Date.Today.Year + 1
         End If
         If optthisyearto.Checked = True Then
-            tyear = Year(Date.Today)
+            tyear = Date.Today.Year
         End If
         If optnextyearto.Checked = True Then
-            tyear = Year(Date.Today) + 1
+            tyear = Date.Today.Year + 1
         End If
         count = False
         'make sure feb 29 is only entered for leap years
@@ -155,9 +155,10 @@ Public Class frmremindem
 
         ' The checks above run first so this conversion only sees dates that exist;
         ' Convert.ToDateTime throws on input like "February 30,2025". The text is built as month
-        ' name, space, day, comma and year, for example "March 5,2025".
-        fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear)
-        todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear)
+        ' name, space, day, comma and year, for example "March 5,2025", and read with the invariant
+        ' culture, whose month names are English, whatever the PC's language.
+        fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear, Globalization.CultureInfo.InvariantCulture)
+        todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear, Globalization.CultureInfo.InvariantCulture)
         'make sure from date is not greater than to date
         'make sure to date is not less than today
         If DateDiff("d", fromdate, todate) < 0 Then
@@ -188,8 +189,8 @@ Public Class frmremindem
             End While
             Bugmelist_1(x).name = txtname.Text
             Bugmelist_1(x).note = txtmsg.Text
-            Bugmelist_1(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear)
-            Bugmelist_1(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear)
+            Bugmelist_1(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear, Globalization.CultureInfo.InvariantCulture)
+            Bugmelist_1(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear, Globalization.CultureInfo.InvariantCulture)
             ' The list runs Sunday to Saturday, so Sunday is stored as 1 and Saturday as 7, the
             ' numbering Visual Basic's Weekday uses by default. A note saved as daily keeps the
             ' value already in the slot, which Load and Delete set to 9.
@@ -208,8 +209,8 @@ Public Class frmremindem
             End While
             Bugmelist_2(x).name = txtname.Text
             Bugmelist_2(x).note = txtmsg.Text
-            Bugmelist_2(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear)
-            Bugmelist_2(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear)
+            Bugmelist_2(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear, Globalization.CultureInfo.InvariantCulture)
+            Bugmelist_2(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear, Globalization.CultureInfo.InvariantCulture)
             If optweekly.Checked = True Then
                 Bugmelist_2(x).weekly = cmbodaysofweek.SelectedIndex + 1 'zero based index
             End If
@@ -225,8 +226,8 @@ Public Class frmremindem
             End While
             Bugmelist_3(x).name = txtname.Text
             Bugmelist_3(x).note = txtmsg.Text
-            Bugmelist_3(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear)
-            Bugmelist_3(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear)
+            Bugmelist_3(x).fromdate = Convert.ToDateTime(cmbofrommonth.Text & " " & cmbofromday.Text & "," & fyear, Globalization.CultureInfo.InvariantCulture)
+            Bugmelist_3(x).todate = Convert.ToDateTime(cmbotomonth.Text & " " & cmbotoday.Text & "," & tyear, Globalization.CultureInfo.InvariantCulture)
             If optweekly.Checked = True Then
                 Bugmelist_3(x).weekly = cmbodaysofweek.SelectedIndex + 1 'zero based index
             End If
@@ -236,8 +237,8 @@ Public Class frmremindem
     End Sub
 
     ''' <summary>
-    ''' Runs every time the form loses focus and rewrites all three users' files from memory. Load
-    ''' empties the files, so this is what puts notes back on disk.
+    ''' Runs every time the form loses focus and rewrites all three users' files from memory, so
+    ''' this is what puts saved notes on disk and takes expired ones off it.
     ''' </summary>
     Private Sub frmremindem_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         Dim rfile, x As Integer
@@ -291,8 +292,8 @@ Public Class frmremindem
     End Sub
 
     ''' <summary>
-    ''' Load reads each user's file into memory, empties the file, then drops expired notes. It
-    ''' repeats this for users 1, 2 and 3.
+    ''' Load reads each user's file into memory, then drops expired notes. It repeats this for users
+    ''' 1, 2 and 3.
     ''' </summary>
     Private Sub frmremindem_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim x As Integer
@@ -316,8 +317,9 @@ Public Class frmremindem
         remdat3_path = (Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\Telvonor\remdat3.dat")
 
 
-        ' Blanks every slot first so entries past the end of the file read as free.
-        For x = 0 To 60
+        ' Blanks every slot first so entries past the end of the file read as free. Slot 61 is
+        ' blanked too, because the shift below moves it into slot 60.
+        For x = 0 To 61
             Bugmelist_1(x).name = ""
             Bugmelist_1(x).note = ""
             Bugmelist_1(x).weekly = 9
@@ -346,18 +348,19 @@ Public Class frmremindem
         FileClose(rfile)
 
         rfile = FreeFile()
-        ' From here the notes exist only in memory until Deactivate writes them back.
-        FileOpen(rfile, remdat1_path, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
+        ' The file keeps its notes until Deactivate rewrites it from memory, so a crash before
+        ' then loses nothing.
+        FileOpen(rfile, remdat1_path, OpenMode.Append, OpenAccess.Write, OpenShare.Shared)
         FileClose(rfile)
 
         ' Removes notes whose to date is before today by shifting later slots down one place. This
         ' keeps the list packed with no gaps, which Save and Deactivate depend on. The scan runs from
         ' the end, so the note shifted into slot x has been checked already.
-        For x = 59 To 0 Step -1
+        For x = 60 To 0 Step -1
             If Not Bugmelist_1(x).note = "" Then
                 ' A note ending today is kept.
                 If Bugmelist_1(x).todate < System.DateTime.Today Then
-                    For y = x To 59
+                    For y = x To 60
                         Bugmelist_1(y).name = Bugmelist_1(y + 1).name
                         Bugmelist_1(y).note = Bugmelist_1(y + 1).note
                         Bugmelist_1(y).weekly = Bugmelist_1(y + 1).weekly
@@ -368,7 +371,7 @@ Public Class frmremindem
             End If
         Next
 
-        For x = 0 To 60
+        For x = 0 To 61
             Bugmelist_2(x).name = ""
             Bugmelist_2(x).note = ""
             Bugmelist_2(x).weekly = 9
@@ -393,13 +396,13 @@ Public Class frmremindem
         FileClose(rfile)
 
         rfile = FreeFile()
-        FileOpen(rfile, remdat2_path, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
+        FileOpen(rfile, remdat2_path, OpenMode.Append, OpenAccess.Write, OpenShare.Shared)
         FileClose(rfile)
 
-        For x = 59 To 0 Step -1
+        For x = 60 To 0 Step -1
             If Not Bugmelist_2(x).note = "" Then
                 If Bugmelist_2(x).todate < System.DateTime.Today Then
-                    For y = x To 59
+                    For y = x To 60
                         Bugmelist_2(y).name = Bugmelist_2(y + 1).name
                         Bugmelist_2(y).note = Bugmelist_2(y + 1).note
                         Bugmelist_2(y).weekly = Bugmelist_2(y + 1).weekly
@@ -410,7 +413,7 @@ Public Class frmremindem
             End If
         Next
 
-        For x = 0 To 60
+        For x = 0 To 61
             Bugmelist_3(x).name = ""
             Bugmelist_3(x).note = ""
             Bugmelist_3(x).weekly = 9
@@ -435,13 +438,13 @@ Public Class frmremindem
         FileClose(rfile)
 
         rfile = FreeFile()
-        FileOpen(rfile, remdat3_path, OpenMode.Output, OpenAccess.Write, OpenShare.Shared)
+        FileOpen(rfile, remdat3_path, OpenMode.Append, OpenAccess.Write, OpenShare.Shared)
         FileClose(rfile)
 
-        For x = 59 To 0 Step -1
+        For x = 60 To 0 Step -1
             If Not Bugmelist_3(x).note = "" Then
                 If Bugmelist_3(x).todate < System.DateTime.Today Then
-                    For y = x To 59
+                    For y = x To 60
                         Bugmelist_3(y).name = Bugmelist_3(y + 1).name
                         Bugmelist_3(y).note = Bugmelist_3(y + 1).note
                         Bugmelist_3(y).weekly = Bugmelist_3(y + 1).weekly

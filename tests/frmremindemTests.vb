@@ -55,23 +55,26 @@ Public Class frmremindemTests
     End Sub
 
     <Fact>
-    Public Sub LoadReadsNotesEmptiesTheFileAndDropsExpiredOnes()
+    Public Sub LoadReadsNotesKeepsTheFileAndDropsExpiredOnes()
+        ' A full list of 61 notes whose last two have expired.
+        Dim later = New With {.text = "later", .todate = Date.Today.AddYears(1)}
         Dim lines As New List(Of String)
-        For Each note In {New With {.text = "gone", .todate = Date.Today.AddDays(-2)},
-                          New With {.text = "gone too", .todate = Date.Today.AddDays(-1)},
-                          New With {.text = "ends today", .todate = Date.Today},
-                          New With {.text = "later", .todate = Date.Today.AddYears(1)}}
+        For Each note In {New With {.text = "ends today", .todate = Date.Today}}.Concat(Enumerable.Repeat(later, 58)).Concat(
+                         {New With {.text = "gone", .todate = Date.Today.AddDays(-2)},
+                          New With {.text = "gone too", .todate = Date.Today.AddDays(-1)}})
             lines.AddRange({"ME", note.text, "4", CStr(#1/1/2000#), CStr(note.todate)})
         Next
         File.WriteAllLines(Path.Combine(folder, "remdat1.dat"), lines)
 
         Dim f = Started()
         Assert.Equal("ends today", Bugmelist_1(0).note)
-        Assert.Equal("later", Bugmelist_1(1).note)
-        Assert.Equal("", Bugmelist_1(2).note)
+        Assert.Equal("later", Bugmelist_1(58).note)
+        Assert.Equal("", Bugmelist_1(59).note)
+        Assert.Equal("", Bugmelist_1(60).note)
+        Assert.Equal(9, Bugmelist_1(60).weekly)
         Assert.Equal(4, Bugmelist_1(1).weekly)
         Assert.Equal(Date.Today.AddYears(1), Bugmelist_1(1).todate)
-        Assert.Equal(0L, New FileInfo(f.remdat1_path).Length)
+        Assert.Equal(lines, File.ReadAllLines(f.remdat1_path))
     End Sub
 
     <Fact>
@@ -92,6 +95,17 @@ Public Class frmremindemTests
         Assert.Equal(New Date(Date.Today.Year, 1, 1), Bugmelist_3(0).fromdate)
         Assert.Equal(Date.Today, Bugmelist_3(0).todate)
         Assert.Equal("", Bugmelist_1(0).note)
+
+        ' The same dates on a PC whose culture has other month names and another calendar.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ar-SA")
+        Try
+            f.cmdsave.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.Equal(New Date(Date.Today.Year, 1, 1), Bugmelist_3(1).fromdate)
+        Assert.Equal(Date.Today, Bugmelist_3(1).todate)
     End Sub
 
     <Fact>
