@@ -70,7 +70,7 @@ Public Class frmremindem
     ''' </summary>
     Private Sub cmdsave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdsave.Click
         Dim x As Integer
-        Dim count As Boolean
+        Dim leapyear As Boolean
         Dim fyear As Integer
         Dim tyear As Integer
         Dim fromdate As Date
@@ -117,35 +117,35 @@ Public Class frmremindem
         If optnextyearto.Checked = True Then
             tyear = Date.Today.Year + 1
         End If
-        count = False
+        leapyear = False
         'make sure feb 29 is only entered for leap years
         If cmbofrommonth.Text = "February" Then
             If cmbofromday.Text = "29" Then
                 ' A year is a leap year if it divides by 400, or by 4 but not by 100. For example,
                 ' 2000 and 2024 pass and 1900 does not.
                 If fyear Mod 400 = 0 Then
-                    count = True
+                    leapyear = True
                 End If
                 If fyear Mod 4 = 0 And fyear Mod 100 <> 0 Then
-                    count = True
+                    leapyear = True
                 End If
-                If count = False Then
+                If leapyear = False Then
                     lbldone.Text = " A NON VALID DATE HAS BEEN ENTERED "
                     lbldone.Refresh()
                     Exit Sub
                 End If
             End If
         End If
-        count = False
+        leapyear = False
         If cmbotomonth.Text = "February" Then
             If cmbotoday.Text = "29" Then
                 If tyear Mod 400 = 0 Then
-                    count = True
+                    leapyear = True
                 End If
                 If tyear Mod 4 = 0 And tyear Mod 100 <> 0 Then
-                    count = True
+                    leapyear = True
                 End If
-                If count = False Then
+                If leapyear = False Then
                     lbldone.Text = " A NON VALID DATE HAS BEEN ENTERED "
                     lbldone.Refresh()
                     Exit Sub
